@@ -164,7 +164,7 @@ Partial Class Domba
         '
         'PictureBox1
         '
-        Me.PictureBox1.Image = My.Resources.Resources.Sheep_by_SolriRio
+        Me.PictureBox1.Image = My.Resources.Resources.Sheep_by_ArtistC
         Me.PictureBox1.Location = New System.Drawing.Point(214, 158)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(80, 80)

@@ -1,0 +1,3 @@
+Public Class Board
+
+End Class
