@@ -200,7 +200,8 @@ Public Class Domba
 
         If ProgressBar2.Value < 100 Then
 
-            ProgressBar2.Value += 10
+            ' A drink takes 25, so steps of 10 can overshoot; thirst stops at 100 as hunger does.
+            ProgressBar2.Value = Math.Min(ProgressBar2.Value + 10, 100)
             vThirst = ProgressBar2.Value
 
         End If
