@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports System.Threading
-
 ''' <summary>
 ''' Starts the program as its users do (My.Application on a thread of its own) and runs a test on
 ''' that thread once the default Form1 shows; the program ends when Form1 closes.
