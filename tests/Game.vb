@@ -43,7 +43,7 @@ Friend Module Game
 
     ''' <summary>Runs a step that opens a message box; closes the box and gives its caption and text.</summary>
     Friend Function Said(ByVal vStep As Action) As (Caption As String, Text As String)
-        Dim vSaid As (Caption As String, Text As String)
+        Dim vSaid As (Caption As String, Text As String) = Nothing
         Using vLook As New System.Windows.Forms.Timer With {.Interval = 20}
             AddHandler vLook.Tick,
                 Sub()
