@@ -108,7 +108,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Out.Click
+    Private Sub Out_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Out.Click
         MessageBox.Show("Your Score : " + Pts.Text, "Result")
         Me.Close()
     End Sub
