@@ -7,7 +7,7 @@ Public Class Menu
         sender.ForeColor = Color.ForestGreen
     End Sub
 
-    Private Sub Menu_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Start.MouseLeave, Credits.MouseLeave, Quit.MouseLeave
+    Private Sub Menu_Over(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Start.MouseLeave, Credits.MouseLeave, Quit.MouseLeave
         sender.ForeColor = Color.Black
     End Sub
     ''' <summary>
@@ -29,7 +29,7 @@ Public Class Menu
         Board1.Panel1.Visible = True
     End Sub
 
-    Private Sub Quit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quit.Click
+    Private Sub Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Quit.Click
         Me.ParentForm.Close()
     End Sub
 End Class
